@@ -54,7 +54,7 @@ Public Class cTaskList
             Next
         End If
     End Function
-    Default Public ReadOnly Property Item(ByVal Index As Object) As cConnection
+    Default Public ReadOnly Property Item(ByVal Index As Object) As cTask
         'used when referencing an element in the collection
         'Index contains either the index or key to the collection,
         'this is why it is declared as Object
