@@ -229,6 +229,7 @@ Public Class Connect
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If MsgBox("Are you sure you want to delete connection " & oCM.Connections.Item(lstConnections.SelectedIndex).Name & "?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "TransData v1.00 (alpha)") = MsgBoxResult.Yes Then
             oCM.Connections.Remove(lstConnections.SelectedIndex)
+            oCM_FinishedLoading()
             txtConnection.ReadOnly = True
             txtFTP.ReadOnly = True
             txtPort.ReadOnly = True

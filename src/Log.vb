@@ -38,6 +38,8 @@ Public Class Log
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim oDateSel As New DateSel()
         oDateSel.ShowDialog()
+        ' Under Mono a dialog that ends by hiding leaves the window that showed it disabled.
+        Me.Enabled = True
         If Not IsNothing(oDateSel.dDate) Then
             oLog.DeleteBefore(oDateSel.dDate, "C:\FTPLog.txt")
             RefreshLog()

@@ -23,6 +23,48 @@ Module Start
         elYear
     End Enum
 
+    Public Sub Main()
+        ' On Linux these are plain file names in the current folder.
+        oPM = New cParManager
+        oPM.ReadFromFile("C:\Param.txt")
+        oCnM = New cCnManager
+        oCnM.ReadFromFile("C:\Cn.txt")
+        Application.Run(New Global.TransData.Main)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the top folder of the connection's server: one try, then ConnRetries more until one
+    ''' succeeds, each written to the log when UseLog is set. Returns the file list, or why the
+    ''' last try failed; bOK tells which.
+    ''' </summary>
+    Public Function LogIn(ByVal oCn As cConnection, ByRef bOK As Boolean) As String
+        Dim intTry As Integer
+        Dim sResult As String
+        Dim oReq As Net.FtpWebRequest
+        For intTry = 0 To CInt(oPM.Parameters("ConnRetries").Value)
+            Try
+                oReq = Net.WebRequest.Create("ftp://" & oCn.FTP & ":" & CStr(oCn.Port) & "/")
+                oReq.Method = Net.WebRequestMethods.Ftp.ListDirectory
+                oReq.Credentials = New Net.NetworkCredential(oCn.UserName, oCn.Password)
+                oReq.UseBinary = (oCn.Transfer <> cConnection.cnTransfer.ASCII)
+                oReq.UsePassive = (oCn.Connection <> cConnection.cnType.Active)
+                Using oResp As Net.WebResponse = oReq.GetResponse()
+                    sResult = New IO.StreamReader(oResp.GetResponseStream()).ReadToEnd()
+                End Using
+                bOK = True
+            Catch ex As Exception
+                sResult = ex.Message
+                bOK = False
+            End Try
+            If oPM.Parameters("UseLog").Value Then
+                Dim oLog As New cLog
+                oLog.AddToLog("Log-in to " & oCn.FTP & ":" & CStr(oCn.Port) & " as " & oCn.UserName & ", try " & CStr(intTry + 1) & ": " & IIf(bOK, "OK", Replace(sResult, vbLf, " ")), "C:\FTPLog.txt")
+            End If
+            If bOK Then Exit For
+        Next
+        Return sResult
+    End Function
+
     Public Function NumKeyOK(ByVal ASCIICode As Long, ByVal strText As String, ByVal intDecimals As Integer) As Boolean
         '
         '/* Returns whether an ASCIICode is allowed for a TextBox with numerical information.
