@@ -49,10 +49,11 @@ Public Class Param
 
     ''' <summary>
     ''' Closing is cancelled and the form only hidden, so the same instance and its oPMLocal stay
-    ''' usable; closing counts as a cancel.
+    ''' usable; closing the visible form counts as a cancel. Mono also raises Closing after OK or
+    ''' Cancel has hidden the form, which leaves bCancel as that button set it.
     ''' </summary>
     Private Sub Param_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        bCancel = True
+        If Me.Visible Then bCancel = True
         Me.Hide()
         e.Cancel = True
     End Sub
@@ -134,6 +135,19 @@ Public Class Param
         Else
             chkTimer.Checked = Not chkExternal.Checked
         End If
+    End Sub
+
+    Private Sub chkExternal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkExternal.CheckedChanged
+        ' Passes chkExternal as sender so the shared handler takes the External branch.
+        chkTimer_CheckedChanged(chkExternal, New System.EventArgs)
+    End Sub
+
+    Private Sub btnExtern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExtern.Click
+        If ofd.ShowDialog() = DialogResult.OK Then txtExtern.Text = ofd.FileName
+    End Sub
+
+    Private Sub btnExtern1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExtern1.Click
+        If ofd.ShowDialog() = DialogResult.OK Then txtExtern1.Text = ofd.FileName
     End Sub
 
     Private Sub TabPage1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Click

@@ -5,12 +5,12 @@ Module Start
     Public WithEvents oCnM As cCnManager       '/* Object containing and managing the connections to the different FTP and WS */
 
     Public Enum Protocol As Byte        '/* The protocol used for an Interface definition */
-        epFTP
+        epFTP = 1
         epXML
     End Enum
 
     Public Enum Trigger As Byte         '/* The interface triggering type */
-        etSchedule
+        etSchedule = 1
         etExternal
     End Enum
 
