@@ -58,7 +58,7 @@ Module Start
             End Try
             If oPM.Parameters("UseLog").Value Then
                 Dim oLog As New cLog
-                oLog.AddToLog("Log-in to " & oCn.FTP & ":" & CStr(oCn.Port) & " as " & oCn.UserName & ", try " & CStr(intTry + 1) & ": " & IIf(bOK, "OK", Replace(sResult, vbLf, " ")), "C:\FTPLog.txt")
+                oLog.AddToLog("Log-in to " & oCn.FTP & ":" & CStr(oCn.Port) & " as " & oCn.UserName & ", try " & CStr(intTry + 1) & ": " & IIf(bOK, "OK", "failed"), "C:\FTPLog.txt")
             End If
             If bOK Then Exit For
         Next

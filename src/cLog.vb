@@ -130,6 +130,12 @@ Public Class cLog
         Dim fHeight As Single
         Dim fTop As Single
 
+        ' Mono's print Graphics takes its coordinates as points, while the margins come in hundredths
+        ' of an inch, so pages would run past their bottom edge. The Graphics is reused from page
+        ' to page, so the scale is set afresh each time.
+        If Not IsNothing(Type.GetType("Mono.Runtime")) Then
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        End If
         oFnt = New Font("Courier New ", 12)
         fHeight = oFnt.GetHeight(e.Graphics)
         'Set the top margin of the page to print
