@@ -1,0 +1,25 @@
+Public Class TaskTests
+    <Fact>
+    Public Sub TasksAreSavedAndReadBackThroughItem()
+        TestFolder.Enter()
+        Dim oSaved As New cTaskManager
+        oSaved.Connections.Add("up.txt", "C:\out", "/in", cTask.tskDirection.Upload, cTask.tskSchedule.SelectedWeekDays, 42, #3/4/2026 10:30:00 AM#)
+        oSaved.Connections.Add("down.txt", "/out", "C:\in", cTask.tskDirection.Download, cTask.tskSchedule.SpecificDateTime, 0, #12/24/2026 11:45:15 PM#)
+        oSaved.WriteToFile("C:\Tasks.txt")
+
+        Dim oRead As New cTaskManager
+        oRead.ReadFromFile("C:\Tasks.txt")
+        Assert.Equal(2, oRead.Connections.Count)
+        For intTask As Integer = 0 To 1
+            Dim oWritten As cTask = oSaved.Connections(intTask)
+            Dim oTask As cTask = oRead.Connections(oWritten.FileName)
+            Assert.Same(oTask, oRead.Connections(intTask))
+            Assert.Equal(oWritten.SourcePath, oTask.SourcePath)
+            Assert.Equal(oWritten.DestPath, oTask.DestPath)
+            Assert.Equal(oWritten.Direction, oTask.Direction)
+            Assert.Equal(oWritten.Schedule, oTask.Schedule)
+            Assert.Equal(oWritten.WeekDays, oTask.WeekDays)
+            Assert.Equal(oWritten.DateTime, oTask.DateTime)
+        Next
+    End Sub
+End Class
