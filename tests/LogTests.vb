@@ -45,7 +45,7 @@ Public Class LogTests
         For intLine As Integer = 1 To 80
             oLog.AddToLog("entry " & intLine, "C:\FTPLog.txt")
         Next
-        Dim sOut As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim sOut As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         IO.Directory.CreateDirectory(sOut)
         Dim aBefore() As String = IO.Directory.GetFiles(sOut, "*.pdf")
         Dim oForm As New Log
@@ -54,14 +54,10 @@ Public Class LogTests
         oForm.Close()
 
         Dim sPdf As String
-        Dim lngSize As Long = -1
         For intWait As Integer = 1 To 120
             Threading.Thread.Sleep(500)
             sPdf = IO.Directory.GetFiles(sOut, "*.pdf").Except(aBefore).FirstOrDefault()
-            If Not IsNothing(sPdf) Then
-                If New IO.FileInfo(sPdf).Length = lngSize Then Exit For
-                lngSize = New IO.FileInfo(sPdf).Length
-            End If
+            If Not IsNothing(sPdf) AndAlso IO.File.ReadAllText(sPdf).TrimEnd().EndsWith("%%EOF") Then Exit For
         Next
         Assert.NotNull(sPdf)
         Dim oPdfToText As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & sPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
