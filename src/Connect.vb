@@ -26,7 +26,7 @@ Public Class Connect
             MsgBox("Cannot connect to a non-existing server!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
             txtQuickFTP.SelectAll()
             Exit Sub
-        ElseIf (Val(txtQuickPort.Text) <= 0) Or (Val(txtQuickPort.Text) >= 65535) Then
+        ElseIf (Val(txtQuickPort.Text) <= 0) Or (Val(txtQuickPort.Text) > 65535) Then
             MsgBox("Invalid port value!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
             txtQuickPort.SelectAll()
             Exit Sub
@@ -46,7 +46,7 @@ Public Class Connect
                 MsgBox("Cannot connect to a non-existing server!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
                 txtFTP.SelectAll()
                 Exit Sub
-            ElseIf (Val(txtPort.Text) <= 0) Or (Val(txtPort.Text) >= 65535) Then
+            ElseIf (Val(txtPort.Text) <= 0) Or (Val(txtPort.Text) > 65535) Then
                 MsgBox("Invalid port value!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
                 txtPort.SelectAll()
                 Exit Sub
@@ -132,7 +132,7 @@ Public Class Connect
                     Exit Sub
                 End If
             End If
-            oCM.Connections.Add(New System.String(CType(txtConnection.Text, Char())).Trim(CChar(" ")), New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" ")), CShort(txtPort.Text), txtUser.Text, txtPwd.Text, CByte(IIf(optBinary.Checked = True, 1, 2)), CByte(IIf(optActive.Checked = True, 1, 2)), chkDefault.Checked)
+            oCM.Connections.Add(New System.String(CType(txtConnection.Text, Char())).Trim(CChar(" ")), New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" ")), CInt(txtPort.Text), txtUser.Text, txtPwd.Text, CByte(IIf(optBinary.Checked = True, 1, 2)), CByte(IIf(optActive.Checked = True, 1, 2)), chkDefault.Checked)
             btnConnect_Click(btnConnect, New System.EventArgs)
             lstConnections.SelectedIndex = oCM.Connections.Count - 1
         End If
@@ -206,7 +206,7 @@ Public Class Connect
             With oCM.Connections.Item(lstConnections.SelectedIndex)
                 .Name = New System.String(CType(txtConnection.Text, Char())).Trim(CChar(" "))
                 .FTP = New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" "))
-                .Port = CShort(txtPort.Text)
+                .Port = CInt(txtPort.Text)
                 .UserName = txtUser.Text
                 .Password = txtPwd.Text
                 .Transfer = CType(IIf(optBinary.Checked = True, cConnection.cnTransfer.Binary, cConnection.cnTransfer.ASCII), cConnection.cnTransfer)

@@ -22,7 +22,7 @@ Public Class Main
                 ' A quick connection is not saved.
                 oCn = New cConnection
                 oCn.FTP = oConnect.txtQuickFTP.Text.Trim(" "c)
-                oCn.Port = CShort(oConnect.txtQuickPort.Text)
+                oCn.Port = CInt(oConnect.txtQuickPort.Text)
                 oCn.UserName = oConnect.txtQuickUser.Text
                 oCn.Password = oConnect.txtQuickPwd.Text
         End Select

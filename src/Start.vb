@@ -70,7 +70,7 @@ Module Start
         '/* Returns whether an ASCIICode is allowed for a TextBox with numerical information.
         '/* When intDecimals=0 only integers are allowed, otherwise the TextBox accepts some decimals.
         '
-        Dim strDecimalSep As String = Format(0.1, "").Substring(2, 1)   '/* Gets the decimal separator for the current computer */
+        Dim strDecimalSep As String = Format(0.1, "").Substring(1, 1)   '/* Gets the decimal separator for the current computer */
         ' Either separator counts as already present, so once "." or "," is in the text no further
         ' separator key is accepted.
         Dim shtDot As Short = strText.IndexOf(".")                      '/* Position of an existing separator (-1 if none) */

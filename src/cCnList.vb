@@ -9,7 +9,7 @@ Public Class cCnList
     Public Sub New()
         mCol = New Collection
     End Sub
-    Public Function Add(ByVal Name As String, ByVal FTP As String, ByVal Port As Short, ByVal UserName As String, ByVal Password As String, ByVal Transfer As cConnection.cnTransfer, ByVal Connection As cConnection.cnType, ByVal DefaultConnection As Boolean) As cConnection
+    Public Function Add(ByVal Name As String, ByVal FTP As String, ByVal Port As Integer, ByVal UserName As String, ByVal Password As String, ByVal Transfer As cConnection.cnTransfer, ByVal Connection As cConnection.cnType, ByVal DefaultConnection As Boolean) As cConnection
         Dim objNewMember As New cConnection
         With objNewMember
             .Name = Name

@@ -40,7 +40,7 @@ Public Class cCnManager
                             Select Case sKey
                                 Case "Name" : Cn.Name = sValue
                                 Case "FTP" : Cn.FTP = sValue
-                                Case "Port" : Cn.Port = CShort(sValue)
+                                Case "Port" : Cn.Port = CInt(sValue)
                                 Case "UserName" : Cn.UserName = sValue
                                 Case "Password" : Cn.Password = sValue
                                 Case "Transfer" : Cn.Transfer = CType(CByte(sValue), cConnection.cnTransfer)

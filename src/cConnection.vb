@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class cConnection
     Private mName, mFTP, mUserName, mPassword As String
-    Private mPort As Short
+    Private mPort As Integer
     Private mTransfer As cnTransfer
     Private mConnection As cnType
     Private mDefaultConnection As Boolean
@@ -35,11 +35,11 @@ Public Class cConnection
             mFTP = Value
         End Set
     End Property
-    Public Property Port() As Short
+    Public Property Port() As Integer
         Get
             Return mPort
         End Get
-        Set(ByVal Value As Short)
+        Set(ByVal Value As Integer)
             mPort = Value
         End Set
     End Property

@@ -33,4 +33,21 @@ Module TestFolder
         Show()
         If Not IsNothing(oError) Then Throw oError
     End Sub
+
+    ''' <summary>
+    ''' Gives Result to the next message box once it shows.
+    ''' </summary>
+    Public Sub AnswerMsgBox(ByVal Result As DialogResult)
+        Dim oTimer As New Timer With {.Interval = 200}
+        AddHandler oTimer.Tick, Sub()
+                                    For Each oForm As Form In Application.OpenForms
+                                        If oForm.Modal And oForm.GetType().Name = "MessageBoxForm" Then
+                                            oTimer.Stop()
+                                            oForm.DialogResult = Result
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        oTimer.Start()
+    End Sub
 End Module
