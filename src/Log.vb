@@ -40,7 +40,7 @@ Public Class Log
         oDateSel.ShowDialog()
         ' Under Mono a dialog that ends by hiding leaves the window that showed it disabled.
         Me.Enabled = True
-        If Not IsNothing(oDateSel.dDate) Then
+        If oDateSel.dDate <> Nothing Then
             oLog.DeleteBefore(oDateSel.dDate, "C:\FTPLog.txt")
             RefreshLog()
         End If

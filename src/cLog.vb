@@ -13,7 +13,7 @@ Public Class cLog
             'open/create file for writing/appending 
             oFile = File.AppendText(FileName)
             'the following is the recommeded syntax for writing to text file
-            oFile.WriteLine(Format(Now, "") & " " & Record)
+            oFile.WriteLine(Format(Now, "yyyy-MM-dd HH:mm:ss") & " " & Record)
         Catch Ex As Exception
             MsgBox("Error while writing connections to file! " & Ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
         Finally
@@ -28,6 +28,7 @@ Public Class cLog
         Dim oFile As StreamReader
         Dim oTmpFile As StreamWriter
         Dim sLine As String
+        Dim bCopied As Boolean
         Dim TmpFileName As String = "C:\FTP_TMP.txt"
 
         If Dir(FileName) <> "" Then
@@ -78,14 +79,15 @@ Public Class cLog
                     oTmpFile.WriteLine(sLine)
                     sLine = oFile.ReadLine()
                 Loop
+                bCopied = True
             Catch exEndOfStream As EndOfStreamException
                 'do not display an error message
                 'when EOF is reached
             Catch exGen As Exception
                 MsgBox("Error occurred while cleaning log file! - " & exGen.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
             Finally
-                ' These steps run after an error too. Both files are closed first so the log can
-                ' be deleted and replaced.
+                ' Both files are closed first so the log can be deleted and replaced. After an
+                ' error the log is kept as it was.
                 If Not oFile Is Nothing Then
                     oFile.Close()
                 End If
@@ -93,9 +95,9 @@ Public Class cLog
                     oTmpFile.Close()
                 End If
                 'remove old log file
-                File.Delete(FileName)
+                If bCopied Then File.Delete(FileName)
                 'rename the new file, replacing the old file
-                If Dir(TmpFileName) <> "" Then
+                If bCopied And Dir(TmpFileName) <> "" Then
                     File.Move(TmpFileName, FileName)
                 End If
             End Try
@@ -116,10 +118,14 @@ Public Class cLog
                 'initialize printing document
                 oDoc = New System.Drawing.Printing.PrintDocument()
                 ' Print raises PrintPage once per page. The class-level reader stays open between
-                ' pages, so each page continues where the last one stopped.
+                ' pages, so each page continues where the last one stopped, and is closed after.
                 oDoc.Print()
             Catch ex As Exception
                 MsgBox("Error occurred while printing log! - " & ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
+            Finally
+                If Not oFile Is Nothing Then
+                    oFile.Close()
+                End If
             End Try
         End If
     End Sub
@@ -141,7 +147,7 @@ Public Class cLog
         'Set the top margin of the page to print
         fTop = e.MarginBounds.Top
 
-        If oFile.Peek() <> 1 Then
+        If oFile.Peek() <> -1 Then
             ' Each line is drawn one font height below the previous one. The first line sits one
             ' line below the top margin.
             Do
@@ -156,6 +162,7 @@ Public Class cLog
 
         'Check if there are more pages, keep printing until oFile.Peek()=-1
         e.HasMorePages = (oFile.Peek() <> -1)
+        oFnt.Dispose()
     End Sub
 
 End Class

@@ -35,6 +35,16 @@ Public Class LogTests
         oForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub DeleteBeforeKeepsTheLogWhenALineCannotBeRead()
+        Dim aLines() As String = {Format(#12/1/2026 9:00:00 AM#, "") & " first", "", Format(#12/2/2026 8:30:00 AM#, "") & " third"}
+        IO.File.WriteAllLines("C:\FTPLog.txt", aLines)
+        AnswerMsgBox(DialogResult.OK)
+        Dim oLog As New cLog
+        oLog.DeleteBefore(#12/1/2026 10:00:00 AM#, "C:\FTPLog.txt")
+        Assert.Equal(aLines, IO.File.ReadAllLines("C:\FTPLog.txt"))
+    End Sub
+
     ''' <summary>
     ''' Needs CUPS with its PDF printer as the default queue (stubs/printer.sh), which writes to
     ''' ~/PDF.
@@ -51,6 +61,8 @@ Public Class LogTests
         Dim oForm As New Log
         oForm.Show()
         oForm.Button1.PerformClick()
+        ' A log-in after printing appends to the log.
+        IO.File.AppendAllText("C:\FTPLog.txt", "")
         oForm.Close()
 
         Dim sPdf As String
