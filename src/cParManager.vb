@@ -71,7 +71,9 @@ Public Class cParManager
                 Catch ex As Exception
                     MsgBox("Error while reading the connections file! " & ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
                 Finally
-                    Scanner.Close()
+                    If Not Scanner Is Nothing Then
+                        Scanner.Close()
+                    End If
                 End Try
                 ' Raised even after an error was reported, but not when defaults are built
                 ' instead.
@@ -107,7 +109,9 @@ Public Class cParManager
             Catch ex As Exception
                 MsgBox("Error while writing connections to file! " & ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
             Finally
-                Scanner.Close()
+                If Not Scanner Is Nothing Then
+                    Scanner.Close()
+                End If
             End Try
         End If
         Return mParList.Count

@@ -92,7 +92,9 @@ Public Class cTaskManager
                 Catch ex As Exception
                     MsgBox("Error while reading the connections file! " & ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
                 Finally
-                    Scanner.Close()
+                    If Not Scanner Is Nothing Then
+                        Scanner.Close()
+                    End If
                 End Try
                 ' Raised even after a read error was reported.
                 RaiseEvent FinishedLoading()
@@ -128,7 +130,9 @@ Public Class cTaskManager
             Catch ex As Exception
                 MsgBox("Error while writing tasks to file! " & ex.Message, MsgBoxStyle.Exclamation, "TransData v1.00 (alpha)")
             Finally
-                Scanner.Close()
+                If Not Scanner Is Nothing Then
+                    Scanner.Close()
+                End If
             End Try
         End If
         Return mTaskList.Count

@@ -22,4 +22,24 @@ Public Class TaskTests
             Assert.Equal(oWritten.DateTime, oTask.DateTime)
         Next
     End Sub
+
+    <Fact>
+    Public Sub SettingsAndTasksFilesThatCannotBeOpenedOrCreatedShowTheError()
+        TestFolder.Enter()
+        Dim oPM As New cParManager
+        Dim oTM As New cTaskManager
+        oPM.FromScratch()
+        oTM.Connections.Add("up.txt", "C:\out", "/in")
+        For Each sFile As String In {"C:\Param.txt", "C:\Tasks.txt"}
+            IO.File.WriteAllText(sFile, "")
+            Using oLock As New IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                AnswerMsgBox(DialogResult.OK)
+                If sFile = "C:\Param.txt" Then oPM.ReadFromFile(sFile) Else oTM.ReadFromFile(sFile)
+            End Using
+        Next
+        AnswerMsgBox(DialogResult.OK)
+        oPM.WriteToFile(IO.Path.Combine("missing", "Param.txt"))
+        AnswerMsgBox(DialogResult.OK)
+        oTM.WriteToFile(IO.Path.Combine("missing", "Tasks.txt"))
+    End Sub
 End Class
