@@ -3,17 +3,16 @@
 ''' </summary>
 Public Class FtpServer
     Implements IDisposable
-    Public ReadOnly Port As Short
+    Public ReadOnly Port As Integer
     Private ReadOnly oProcess As Process
 
     Public Sub New()
         Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(sRoot)
         IO.File.WriteAllText(IO.Path.Combine(sRoot, "report.csv"), "1;2;3")
-        ' cConnection holds the port as a Short, so it is taken below 32768.
         Dim oRandom As New Random
         Do
-            Port = CShort(oRandom.Next(20000, 32000))
+            Port = oRandom.Next(20000, 32000)
             Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, Port)
             Try
                 oListener.Start()
