@@ -22,7 +22,7 @@ Public Class Connect
 #End Region
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuickConnect.Click
-        If New System.String(CType(txtQuickFTP.Text, Char())).Trim(CChar(" ")) = String.Empty Then
+        If txtQuickFTP.Text.Trim(" "c) = String.Empty Then
             MsgBox("Cannot connect to a non-existing server!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
             txtQuickFTP.SelectAll()
             Exit Sub
@@ -42,7 +42,7 @@ Public Class Connect
 
     Private Sub btnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnect.Click
         If btnConnect.ImageIndex = 0 Then
-            If New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" ")) = String.Empty Then
+            If txtFTP.Text.Trim(" "c) = String.Empty Then
                 MsgBox("Cannot connect to a non-existing server!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
                 txtFTP.SelectAll()
                 Exit Sub
@@ -132,7 +132,7 @@ Public Class Connect
                     Exit Sub
                 End If
             End If
-            oCM.Connections.Add(New System.String(CType(txtConnection.Text, Char())).Trim(CChar(" ")), New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" ")), CInt(txtPort.Text), txtUser.Text, txtPwd.Text, CByte(IIf(optBinary.Checked = True, 1, 2)), CByte(IIf(optActive.Checked = True, 1, 2)), chkDefault.Checked)
+            oCM.Connections.Add(txtConnection.Text.Trim(" "c), txtFTP.Text.Trim(" "c), CInt(txtPort.Text), txtUser.Text, txtPwd.Text, CByte(IIf(optBinary.Checked = True, 1, 2)), CByte(IIf(optActive.Checked = True, 1, 2)), chkDefault.Checked)
             btnConnect_Click(btnConnect, New System.EventArgs)
             lstConnections.SelectedIndex = oCM.Connections.Count - 1
         End If
@@ -204,8 +204,8 @@ Public Class Connect
                 Exit Sub
             End If
             With oCM.Connections.Item(lstConnections.SelectedIndex)
-                .Name = New System.String(CType(txtConnection.Text, Char())).Trim(CChar(" "))
-                .FTP = New System.String(CType(txtFTP.Text, Char())).Trim(CChar(" "))
+                .Name = txtConnection.Text.Trim(" "c)
+                .FTP = txtFTP.Text.Trim(" "c)
                 .Port = CInt(txtPort.Text)
                 .UserName = txtUser.Text
                 .Password = txtPwd.Text
