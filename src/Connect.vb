@@ -21,7 +21,7 @@ Public Class Connect
 
 #End Region
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuickConnect.Click
+    Private Sub btnQuickConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuickConnect.Click
         If txtQuickFTP.Text.Trim(" "c) = String.Empty Then
             MsgBox("Cannot connect to a non-existing server!", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "TransData v1.00 (alpha)")
             txtQuickFTP.SelectAll()
