@@ -132,7 +132,7 @@ Public Class Connect
                     Exit Sub
                 End If
             End If
-            oCM.Connections.Add(txtConnection.Text.Trim(" "c), txtFTP.Text.Trim(" "c), CInt(txtPort.Text), txtUser.Text, txtPwd.Text, CByte(IIf(optBinary.Checked = True, 1, 2)), CByte(IIf(optActive.Checked = True, 1, 2)), chkDefault.Checked)
+            oCM.Connections.Add(txtConnection.Text.Trim(" "c), txtFTP.Text.Trim(" "c), CInt(txtPort.Text), txtUser.Text, txtPwd.Text, CType(IIf(optBinary.Checked = True, cConnection.cnTransfer.Binary, cConnection.cnTransfer.ASCII), cConnection.cnTransfer), CType(IIf(optActive.Checked = True, cConnection.cnType.Active, cConnection.cnType.Passive), cConnection.cnType), chkDefault.Checked)
             btnConnect_Click(btnConnect, New System.EventArgs)
             lstConnections.SelectedIndex = oCM.Connections.Count - 1
         End If

@@ -24,11 +24,11 @@ Public Class Param
         ' LogStore must be -1 or a valid item index, or the assignment throws.
         cboLog.SelectedIndex = oPMLocal.Parameters("LogStore").Value
 
-        ' Only 1 shows FTP; any other stored value shows XML, and saving then writes 2.
-        chkFTP.Checked = (CByte(oPMLocal.Parameters("Protocol").Value) = 1)
+        ' Only epFTP shows FTP; any other stored value shows XML, and saving then writes epXML.
+        chkFTP.Checked = (CByte(oPMLocal.Parameters("Protocol").Value) = Start.Protocol.epFTP)
         chkXML.Checked = Not chkFTP.Checked
 
-        chkTimer.Checked = (CByte(oPMLocal.Parameters("Trigger").Value) = 1)
+        chkTimer.Checked = (CByte(oPMLocal.Parameters("Trigger").Value) = Start.Trigger.etSchedule)
         chkExternal.Checked = Not chkTimer.Checked
         chkExtern.Checked = oPMLocal.Parameters("ExternalApp").Value
         txtExtern.Text = oPMLocal.Parameters("ExAppName").Value
@@ -68,9 +68,9 @@ Public Class Param
             .Parameters("UseLog").Value = chkLog.Checked
             .Parameters("LogStore").Value = cboLog.SelectedIndex
 
-            ' Must match the load mapping: 1 is FTP or Timer, 2 the other choice.
-            .Parameters("Protocol").Value = IIf(chkFTP.Checked, 1, 2)
-            .Parameters("Trigger").Value = IIf(chkTimer.Checked, 1, 2)
+            ' Must match the load mapping.
+            .Parameters("Protocol").Value = IIf(chkFTP.Checked, Start.Protocol.epFTP, Start.Protocol.epXML)
+            .Parameters("Trigger").Value = IIf(chkTimer.Checked, Start.Trigger.etSchedule, Start.Trigger.etExternal)
             .Parameters("ExternalApp").Value = chkExtern.Checked
             .Parameters("ExAppName").Value = txtExtern.Text
             .Parameters("ExAppName1").Value = txtExtern1.Text
