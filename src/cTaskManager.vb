@@ -59,7 +59,7 @@ Public Class cTaskManager
                                             Else
                                                 If Line.IndexOf("WeekDays:") >= 0 Then
                                                     sType = Line.Substring(9).Trim(" "c)
-                                                    Task.WeekDays = CType(CShort(sType), Short)
+                                                    Task.WeekDays = CShort(sType)
                                                 Else
                                                     If Line.IndexOf("DateTime:") >= 0 Then
                                                         sType = Line.Substring(9).Trim(" "c)
