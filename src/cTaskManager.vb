@@ -12,7 +12,7 @@ Public Class cTaskManager
     ''' <summary>
     ''' The property returns the task list, and its setter ignores the value it is given.
     ''' </summary>
-    Public Property Connections() As cTaskList
+    Public Property Tasks() As cTaskList
         Get
             Return mTaskList
         End Get

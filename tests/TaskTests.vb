@@ -3,17 +3,17 @@ Public Class TaskTests
     Public Sub TasksAreSavedAndReadBackThroughItem()
         TestFolder.Enter()
         Dim oSaved As New cTaskManager
-        oSaved.Connections.Add("up.txt", "C:\out", "/in", cTask.tskDirection.Upload, cTask.tskSchedule.SelectedWeekDays, 42, #3/4/2026 10:30:00 AM#)
-        oSaved.Connections.Add("down.txt", "/out", "C:\in", cTask.tskDirection.Download, cTask.tskSchedule.SpecificDateTime, 0, #12/24/2026 11:45:15 PM#)
+        oSaved.Tasks.Add("up.txt", "C:\out", "/in", cTask.tskDirection.Upload, cTask.tskSchedule.SelectedWeekDays, 42, #3/4/2026 10:30:00 AM#)
+        oSaved.Tasks.Add("down.txt", "/out", "C:\in", cTask.tskDirection.Download, cTask.tskSchedule.SpecificDateTime, 0, #12/24/2026 11:45:15 PM#)
         oSaved.WriteToFile("C:\Tasks.txt")
 
         Dim oRead As New cTaskManager
         oRead.ReadFromFile("C:\Tasks.txt")
-        Assert.Equal(2, oRead.Connections.Count)
+        Assert.Equal(2, oRead.Tasks.Count)
         For intTask As Integer = 0 To 1
-            Dim oWritten As cTask = oSaved.Connections(intTask)
-            Dim oTask As cTask = oRead.Connections(oWritten.FileName)
-            Assert.Same(oTask, oRead.Connections(intTask))
+            Dim oWritten As cTask = oSaved.Tasks(intTask)
+            Dim oTask As cTask = oRead.Tasks(oWritten.FileName)
+            Assert.Same(oTask, oRead.Tasks(intTask))
             Assert.Equal(oWritten.SourcePath, oTask.SourcePath)
             Assert.Equal(oWritten.DestPath, oTask.DestPath)
             Assert.Equal(oWritten.Direction, oTask.Direction)
@@ -29,7 +29,7 @@ Public Class TaskTests
         Dim oPM As New cParManager
         Dim oTM As New cTaskManager
         oPM.FromScratch()
-        oTM.Connections.Add("up.txt", "C:\out", "/in")
+        oTM.Tasks.Add("up.txt", "C:\out", "/in")
         For Each sFile As String In {"C:\Param.txt", "C:\Tasks.txt"}
             IO.File.WriteAllText(sFile, "")
             Using oLock As New IO.FileStream(sFile, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
